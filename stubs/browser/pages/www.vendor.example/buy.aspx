@@ -1,0 +1,1 @@
+../../www.vendor.example
