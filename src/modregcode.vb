@@ -12,9 +12,13 @@ Module modregcode
         End Using
     End Function
 
+    Private Function KeyPath(ByVal name As String) As String
+        Return "HKEY_CURRENT_USER\Software\" & name
+    End Function
+
     Public Sub register(ByVal name As String, ByVal trial As Boolean, ByVal count As String)
-        Registry.SetValue("HKEY_CURRENT_USER\Software\" & name, "trial", trial.ToString())
-        Registry.SetValue("HKEY_CURRENT_USER\Software\" & name, "count", count)
+        Registry.SetValue(KeyPath(name), "trial", trial.ToString())
+        Registry.SetValue(KeyPath(name), "count", count)
     End Sub
 
     ''' <summary>
@@ -22,7 +26,7 @@ Module modregcode
     ''' start takes one use, and with none left "Use trial" is disabled.
     ''' </summary>
     Public Sub validate_(ByVal name As String)
-        Dim path As String = "HKEY_CURRENT_USER\Software\" & name
+        Dim path As String = KeyPath(name)
         If Registry.GetValue(path, "trial", Nothing) Is Nothing Then
             register(name, True, "30")
         End If
